@@ -674,6 +674,3 @@ Namespace My
         End Property
     End Class
 End Namespace
-
-Namespace My
-End Namespace
