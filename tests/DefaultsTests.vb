@@ -1,4 +1,4 @@
-' Job 1, read from the default instance. SaveTests loads that instance
+' Declared defaults, read from the default instance. SaveTests loads that instance
 ' before anything is saved, so these tests see a fresh settings folder.
 Public Class DefaultsTests
     <Fact>

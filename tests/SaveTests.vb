@@ -1,4 +1,4 @@
-' Jobs 2, 3 and 4: what one instance saves is what a fresh one reads back.
+' What one instance saves is what a fresh one reads back.
 Public Class SaveTests
     Public Sub New()
         ' The default instance reads the whole store on first use: load it before
